@@ -1,0 +1,69 @@
+Namespace RENRIVO
+Partial Class appsettings
+    Inherits DevComponents.DotNetBar.Metro.MetroForm
+
+    Friend WithEvents LabelX20 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SwitchButton16 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX22 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ExpandablePanel3 As DevComponents.DotNetBar.ExpandablePanel
+    Friend WithEvents SwitchButton17 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX23 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SwitchButton18 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX24 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SwitchButton19 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX25 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SwitchButton20 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX26 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelX27 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents myversion As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX28 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX29 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX30 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents LabelX31 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents RichTextBox1 As DevComponents.DotNetBar.Controls.RichTextBoxEx
+    Friend WithEvents ButtonX8 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents CircularProgress1 As DevComponents.DotNetBar.Controls.CircularProgress
+    Friend WithEvents updatestatusnotif As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SwitchButton21 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX32 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SwitchButton22 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX33 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SwitchButton23 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX34 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SwitchButton24 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX35 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SwitchButton25 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX36 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SwitchButton27 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX38 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SwitchButton28 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX39 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SwitchButton29 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX40 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SwitchButton30 As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX41 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ExpandablePanel4 As DevComponents.DotNetBar.ExpandablePanel
+    Friend WithEvents cua As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX15 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents changeuseragent As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents LabelX42 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ComboItem15 As DevComponents.Editors.ComboItem
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents BackgroundWorker2 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LabelX37 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ButtonX5 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents LabelX43 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ButtonX7 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX9 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents LabelX44 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ComboItem1 As DevComponents.Editors.ComboItem
+    Friend WithEvents voicenotif As DevComponents.DotNetBar.Controls.SwitchButton
+    Friend WithEvents LabelX45 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ButtonX10 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents LabelX46 As DevComponents.DotNetBar.LabelX
+End Class
+End Namespace
