@@ -4,6 +4,9 @@
 ''' beside it.
 ''' </summary>
 Public Class Form1
+    Private Sub Form1_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        register()
+    End Sub
     ''' <summary>
     ''' The ProgID is the extension without its dot: ".htm" gives Substring(1, 3) = "htm", so the
     ''' command goes under HKEY_CLASSES_ROOT\htm\shell\open\command. Setting the extension key's

@@ -5,7 +5,7 @@ Namespace My
             If e.CommandLine.Count > 0 Then
                 For Each s As String In e.CommandLine
                     If s.StartsWith("DORRODEX-APP-DIAG-SERVICE") Then
-                        Dim parse As String = s.Remove(0, 20)
+                        Dim parse As String = s.Remove(0, 25)
                         If parse.StartsWith("ERROR-INIT") Then
                             ' Skips "ERROR-INIT" plus one separator character.
                             Dim c As String = parse.Remove(0, 11)

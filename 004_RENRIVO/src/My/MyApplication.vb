@@ -21,10 +21,10 @@ Namespace My
                 ' Every argument is handled in turn, so one launch can open several viewers, tabs
                 ' or forms.
                 For Each args In e.CommandLine
-                    If args.StartsWith("RENRIVO<APPVERSION_RC1><BROWSERAPP><ENGINE_R9>&var=") Then
-                        ' Remove throws if the argument is shorter than 54 characters, and
-                        ' everything after those characters is passed on as the protocol value.
-                        Dim varcache As String = args.Remove(0, 54)
+                    If args.StartsWith("RENRIVO<APPVERSION_RC1><BROWSERAPP><ENGINE_R9>&var=") OrElse args.StartsWith("RENRIVO<APPVERSION_RC1><BROWSERAPP><ENGINE_R8>&var=") Then
+                        ' Both prefixes are 51 characters; everything after them is passed on
+                        ' as the protocol value.
+                        Dim varcache As String = args.Remove(0, 51)
                         stp.applicationprotocol(varcache)
                     ElseIf args.EndsWith(".php") Then
                         Dim dgv As New sourceviewer()
@@ -323,11 +323,12 @@ Namespace My
                             MainForm = importbkm
                             importbkm.TextBox1.Text = args
                             importbkm.readbkm()
-                        ElseIf args.StartsWith("RENRIVO<APPVERSION_RC1><BROWSERAPP><ENGINE_R9>&var=") Then
-                            ' As in StartupNextInstance, this drops the first 54 characters; a
-                            ' shorter argument makes Remove throw.
-                            Dim varcache As String = args.Remove(0, 54)
+                        ElseIf args.StartsWith("RENRIVO<APPVERSION_RC1><BROWSERAPP><ENGINE_R9>&var=") OrElse args.StartsWith("RENRIVO<APPVERSION_RC1><BROWSERAPP><ENGINE_R8>&var=") Then
+                            ' As in StartupNextInstance, this drops the 51-character prefix.
+                            Dim varcache As String = args.Remove(0, 51)
                             stp.applicationprotocol(varcache)
+                        ElseIf args = "YRCG_SOFTWARE_RUN_EXE.Register(Variable.mod{445});Regserver=vendor.example&getprocess=awesomium;architecture=456" Then
+
                         Else
                             ' Any argument not matched above is handed to stp.start as the address
                             ' to open.

@@ -534,7 +534,7 @@ Partial Public Class userinterface
     End Sub
 
 
-    Private Sub MyWebControl_Crashed1(ByVal sender As Object, ByVal e As CrashedEventArgs) Handles MyWebControl.Crashed
+    Private Sub MyWebControl_Crashed1(ByVal sender As Object, ByVal e As CrashedEventArgs)
         Try
             Process.Start("reweb.exe", "")
         Catch ex As Exception

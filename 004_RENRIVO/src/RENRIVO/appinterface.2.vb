@@ -255,7 +255,7 @@ Partial Public Class appinterface
 
     End Sub
 
-    Private Sub MyWebControl_Disposed(sender As Object, e As EventArgs)
+    Private Sub MyWebControl_Disposed(sender As Object, e As EventArgs) Handles MyWebControl.Disposed
 
     End Sub
 
@@ -410,7 +410,7 @@ Partial Public Class appinterface
         windowsstate = form1.WindowState
 
         Dim sjs As popup = New popup
-        AddHandler sjs.FormClosing, AddressOf ay
+        AddHandler sjs.FormClosing, AddressOf popupclosing
         ' The popup uses this tab's web session rather than a new one.
         sjs.popupcontrol.WebSession = MyWebControl.WebSession
         sjs.popupcontrol.Source = New Uri("http://weblink.example/errorcodes.html")

@@ -37,7 +37,7 @@ Partial Public Class appinterface
             termtype = "Term"
         End If
 
-        Dim searchselection As New MenuItem("&Search for &this " & termtype, AddressOf search)
+        Dim searchselection As New MenuItem("&Search for &this " & termtype, AddressOf searchtext)
         Dim dictateitem As New MenuItem("&Dictate Selected", AddressOf speakform1)
 
 
@@ -80,7 +80,7 @@ Partial Public Class appinterface
         dictaterservice = New ComponentModel.BackgroundWorker
         ' Both handlers are attached before RunWorkerAsync, so completion always reaches
         ' dictationfinished.
-        AddHandler dictaterservice.DoWork, AddressOf dictation
+        AddHandler dictaterservice.DoWork, AddressOf speakthelines
         AddHandler dictaterservice.RunWorkerCompleted, AddressOf dictationfinished
         dictaterservice.RunWorkerAsync()
     End Sub
@@ -169,8 +169,8 @@ Partial Public Class appinterface
         ' follows the link instead of acting on the image.
         Dim copyimage As New MenuItem("&Copy Image", AddressOf copyimageclick)
         Dim copyimageaddr As New MenuItem("&Copy Image Address", AddressOf copyimageaddres)
-        Dim linkcopy As New MenuItem("Copy Link &Location", AddressOf copyposteditem)
-        Dim openinnew As New MenuItem("Save Link &As", AddressOf saveaslink)
+        Dim linkcopy As New MenuItem("Copy Link &Location", AddressOf copylinkclick_Click)
+        Dim openinnew As New MenuItem("Save Link &As", AddressOf savelinkas)
         Dim saveimage As New MenuItem("&Save Image As", AddressOf saveimageas)
 
 
@@ -489,9 +489,9 @@ Partial Public Class appinterface
     End Function
     Private Sub textlinkmenushow(a As Control, point As Point, text As String)
         Dim contextmenu As New ContextMenu
-        Dim copyitem As New MenuItem("&Copy URL", AddressOf copyurlml)
+        Dim copyitem As New MenuItem("&Copy URL", AddressOf copytexts)
         Dim viewsourcelink As New MenuItem("&View Source of " & selectedurlcoontext.ToString, AddressOf viewsourceselection)
-        Dim urlsaveitem As New MenuItem("&Save Selected URL &As", AddressOf savelinkurl)
+        Dim urlsaveitem As New MenuItem("&Save Selected URL &As", AddressOf saveselectionasa)
         Dim linknewtabitem As New MenuItem("&Open URL in New Tab (" & selectedurlcoontext.ToString & ")", AddressOf contextopenurlinnewtab)
         contextmenu.MenuItems.Add(linknewtabitem)
         contextmenu.MenuItems.Add(copyitem)
@@ -523,8 +523,8 @@ Partial Public Class appinterface
     End Sub
     Private Sub emaillinkmenushow(a As Control, point As Point, text As String)
         Dim contextmenu As New ContextMenu
-        Dim copyitem As New MenuItem("&Copy Email Address", AddressOf copyemail)
-        Dim emailsaveitem As New MenuItem("&Save Email Address &As", AddressOf saveemailaddress)
+        Dim copyitem As New MenuItem("&Copy Email Address", AddressOf copytexts)
+        Dim emailsaveitem As New MenuItem("&Save Email Address &As", AddressOf saveselectionasa)
         Dim mailtoitem As New MenuItem("&Mail to " & selectedemailaddress.ToString, AddressOf mailtofunc)
         contextmenu.MenuItems.Add(mailtoitem)
         contextmenu.MenuItems.Add(copyitem)

@@ -535,5 +535,205 @@ Partial Public Class appinterface
     Private Sub userinterface_GotFocus(sender As Object, e As System.EventArgs) Handles Me.GotFocus
 
     End Sub
+
+    Private Sub userinterface_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseDown
+        Me.DoDragDrop(Me, DragDropEffects.Copy)
+    End Sub
+
+    Private Sub PictureBox6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PictureBox6.Click
+        MyWebControl.RequestPageInfo()
+    End Sub
+
+    Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer2.Tick
+        If Awesomium.Core.WebCore.IsRunning Then
+        Else
+            form1.iscrash = True
+            Process.Start(Application.StartupPath & "\reweb.exe", "CRASH" & "#" & MyWebControl.Source.AbsoluteUri)
+            Application.Exit()
+            ' Application.Exit returns here, so the timer is stopped to keep a later tick from
+            ' starting reweb.exe again.
+            Timer2.Enabled = False
+        End If
+    End Sub
+
+    Private Sub MyWebControl_ShowJavascriptDialog(ByVal sender As Object, ByVal e As Awesomium.Core.JavascriptDialogEventArgs) Handles MyWebControl.ShowJavascriptDialog
+
+    End Sub
+
+    Private Sub MyWebControl_NativeViewInitialized(ByVal sender As Object, ByVal e As Awesomium.Core.WebViewEventArgs) Handles MyWebControl.NativeViewInitialized
+
+    End Sub
+
+    Private Sub MyWebControl_CertificateError(ByVal sender As Object, ByVal e As Awesomium.Core.CertificateErrorEventArgs) Handles MyWebControl.CertificateError
+        ' Yes continues to the site; any other answer replaces the page with the stored error HTML.
+        If Not e.Error = Awesomium.Core.CertError.None Then
+            Dim c As New security
+            c.Text = c.Text & " - " & e.Error.ToString
+            c.errorname.Text = e.Error.ToString
+            c.ignorable.Text = e.IsOverridable.ToString
+            c.TextBox1.Text = e.Url.ToString
+            If c.ShowDialog() = DialogResult.Yes Then
+                e.Handled = Awesomium.Core.EventHandling.Modal
+                e.Ignore = True
+            Else
+                MyWebControl.LoadHTML(My.Settings.certerror)
+            End If
+        End If
+    End Sub
+
+    Private Sub MyWebControl_ShowPageInfo(ByVal sender As Object, ByVal e As Awesomium.Core.PageInfoEventArgs) Handles MyWebControl.ShowPageInfo
+        pageinfobar.LabelX11.Text = e.Info.PageURL.Host.ToString
+        pageinfobar.LabelX4.Text = e.Info.CertIssuer.ToString
+        pageinfobar.LabelX6.Text = e.Info.CertSubject.ToString
+        ' An empty issuer counts as an unencrypted connection and overwrites the labels above.
+        If e.Info.CertIssuer.Length > 0 Then
+            pageinfobar.LabelX1.Text = "This website has supplied a security certificate which is listed below."
+            pageinfobar.LabelX10.Text = "The connection is encrypted"
+            pageinfobar.issuedtoimage.Image = resx.returnapproval()
+            pageinfobar.issuerimage.Image = resx.returnapproval()
+            pageinfobar.locked.Image = resx.returnlock()
+        Else
+            pageinfobar.LabelX1.Text = "This website has not supplied any security certificate or information."
+            pageinfobar.LabelX4.Text = "No Certificate Present"
+            pageinfobar.LabelX6.Text = "No Certificate Present"
+            pageinfobar.LabelX10.Text = "The connection is not encrypted"
+            pageinfobar.issuedtoimage.Image = resx.returndelshield()
+            pageinfobar.issuerimage.Image = resx.returndelshield()
+            pageinfobar.locked.Image = resx.returnunlock()
+        End If
+
+        If e.Info.CertError = Awesomium.Core.CertError.None Then
+            pageinfobar.LabelX8.Text = "No security errors present"
+            pageinfobar.serrors.Image = resx.returnapproval()
+        Else
+            pageinfobar.LabelX8.Text = "Some security errors are present"
+            pageinfobar.serrors.Image = resx.returnwarningshield()
+        End If
+
+        If My.Settings.ospfcssstatus = True Then
+            pageinfobar.LabelX13.Text = "OSPFC Safe Site is on"
+        Else
+            pageinfobar.LabelX13.Text = "OSPFC Safe Site is off"
+        End If
+
+        If My.Settings.parentalcontrolstatus = True Then
+            If My.Settings.parentalcontrollevel = "S" Then
+                pageinfobar.LabelX14.Text = "The parental control is strict"
+            ElseIf My.Settings.parentalcontrollevel = "L" Then
+                pageinfobar.LabelX14.Text = "The parental control is linient"
+            Else
+                pageinfobar.LabelX14.Text = "The parental control is moderate"
+            End If
+        Else
+            pageinfobar.LabelX14.Text = "The parental control is off"
+        End If
+
+        Dim pos = New Point(Me.PointToScreen(Me.faviconholder.Location))
+        pageinfobar.Location = New Point(pos.X - 18, pos.Y + 22)
+        pageinfobar.ShowDialog()
+    End Sub
+
+    Private Sub MyWebControl_WindowClose(ByVal sender As Object, ByVal e As Awesomium.Core.WindowCloseEventArgs) Handles MyWebControl.WindowClose
+        ' This control fills its own window, so the page's request closes that window.
+        If MessageBox.Show("This page is requesting to close this window. Are you sure you want to close this window?", "DORRODEX Weblink", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = System.Windows.Forms.DialogResult.Yes Then
+            Me.ParentForm.Close()
+        End If
+    End Sub
+
+    Private Sub ComboBox1_PreviewKeyDown(ByVal sender As Object, ByVal e As PreviewKeyDownEventArgs) Handles ComboBox1.PreviewKeyDown
+        If e.Control And e.KeyCode = Keys.Enter Then
+            navigatepropogate("http://" & ComboBox1.Text & My.Settings.defdomainend)
+            shownotiffscreen("We have automatically redirected you to the website." & vbNewLine &
+                             "To change the default domain label (" & My.Settings.defdomainend & ") at settings.")
+            MyWebControl.Focus()
+        ElseIf e.KeyCode = Keys.Enter Then
+            navigatepropogate(ComboBox1.Text)
+            MyWebControl.Focus()
+        ElseIf e.Control And e.KeyCode = Keys.A Then
+            ComboBox1.SelectAll()
+        End If
+    End Sub
+
+    Private Sub SliderItem1_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles SliderItem1.ValueChanged
+        SliderItem1.Text = SliderItem1.Value.ToString & "%"
+        ' The slider value is the zoom percentage.
+        MyWebControl.Zoom = SliderItem1.Value
+    End Sub
+
+    Private Sub ButtonItem3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem3.Click
+        gofullscreen()
+    End Sub
+
+    Private Sub ButtonItem2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem2.Click
+        MyWebControl.RequestPageInfo()
+    End Sub
+
+    Private Sub ButtonItem8_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem8.Click
+        Application.Exit()
+    End Sub
+
+    Private Sub ButtonItem6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem6.Click
+        appsettings.SuperTabControl1.SelectedTabIndex = 4
+        appsettings.ShowDialog()
+    End Sub
+
+    Private Sub ButtonItem10_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem10.Click
+        summary.SuperTabControl1.SelectedTabIndex = 1
+        summary.Show()
+    End Sub
+
+    Private Sub ButtonItem9_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem9.Click
+        summary.SuperTabControl1.SelectedTabIndex = 0
+        summary.Show()
+    End Sub
+
+    Private Sub ButtonItem11_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem11.Click
+        summary.SuperTabControl1.SelectedTabIndex = 2
+        summary.Show()
+    End Sub
+
+    Private Sub ButtonItem4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem4.Click
+        ' The button text shows the action available after this toggle.
+        If My.Settings.bkmcollection.Contains(MyWebControl.Title & "²²" & MyWebControl.Source.ToString) Then
+            ButtonItem4.Text = "Bookmark It"
+            My.Settings.bkmcollection.Remove(MyWebControl.Title & "²²" & MyWebControl.Source.ToString)
+        Else
+            ButtonItem4.Text = "Unbookmark It"
+            My.Settings.bkmcollection.Add(MyWebControl.Title & "²²" & MyWebControl.Source.ToString)
+        End If
+    End Sub
+
+    Private Sub ButtonItem7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem7.Click
+        appsettings.ShowDialog()
+    End Sub
+
+    Private Sub Picturebox4_Click1(ByVal sender As Object, ByVal e As EventArgs) Handles Picturebox4.Click
+        stp.start()
+    End Sub
+
+    Private Sub fndinpagestripitemclick()
+        If search.ShowDialog = Windows.Forms.DialogResult.Yes Then
+            ' Backslashes are escaped before quotes; the checkbox value is passed as the
+            ' JavaScript literal true or false.
+            MyWebControl.ExecuteJavascript("window.find(""" & search.searchtext.Text.Replace("\", "\\").Replace("""", "\""") & """, " & search.CheckBoxX1.Checked.ToString.ToLower & ", false);")
+        End If
+    End Sub
+
+    Private Sub ButtonItem14_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonItem14.Click
+        fndinpagestripitemclick()
+    End Sub
+
+    Private Sub PictureBox3_Click_2(ByVal sender As Object, ByVal e As EventArgs) Handles PictureBox3.Click
+        ' The keyboard types into the page if it has focus, and into the address bar otherwise.
+        If MyWebControl.Focused = True Then
+            TouchKeyboard1.ShowKeyboard(MyWebControl, DevComponents.DotNetBar.Keyboard.TouchKeyboardStyle.Floating)
+        Else
+            TouchKeyboard1.ShowKeyboard(ComboBox1, DevComponents.DotNetBar.Keyboard.TouchKeyboardStyle.Floating)
+        End If
+    End Sub
+
+    Private Sub turbo_Click(ByVal sender As Object, ByVal e As EventArgs) Handles turbo.Click
+        turboprompt.ShowDialog()
+    End Sub
 End Class
 End Namespace

@@ -412,7 +412,7 @@ Partial Public Class userinterface
     Private Sub knowmoreabouterrorcodes()
         windowsstate = form1.WindowState
         Dim pu As New popup
-        AddHandler pu.FormClosing, AddressOf cv
+        AddHandler pu.FormClosing, AddressOf popupclosing
         pu.popupcontrol.WebSession = MyWebControl.WebSession
         pu.popupcontrol.Source = New Uri("http://weblink.example/errorcodes.html")
         pu.WindowState = FormWindowState.Maximized

@@ -108,9 +108,9 @@ Partial Public Class userinterface
     End Sub
     Private Sub linkmenushow(ByVal a As Control, point As Point)
         Dim cmenu As New ContextMenu
-        Dim openlink As New MenuItem("&Open Link in New Tab", AddressOf cw)
-        Dim savezas As New MenuItem("&Save Link as", AddressOf cx)
-        Dim copylinklocation As New MenuItem("Copy Link &Location", AddressOf cy)
+        Dim openlink As New MenuItem("&Open Link in New Tab", AddressOf openlinkinnewtab)
+        Dim savezas As New MenuItem("&Save Link as", AddressOf savelinkas)
+        Dim copylinklocation As New MenuItem("Copy Link &Location", AddressOf copylinkclick_Click)
         cmenu.MenuItems.Add(openlink)
         cmenu.MenuItems.Add(copylinklocation)
         cmenu.MenuItems.Add("-")
@@ -140,8 +140,8 @@ Partial Public Class userinterface
     Private Sub textmenushow(ByVal a As Control, point As Point, text As String)
         Dim cmenu As New ContextMenu
         Dim typex As String = "Term"
-        Dim copyo As New MenuItem("&Copy", AddressOf cz)
-        Dim saveas As New MenuItem("&Save Selection &As", AddressOf da)
+        Dim copyo As New MenuItem("&Copy", AddressOf copytexts)
+        Dim saveas As New MenuItem("&Save Selection &As", AddressOf saveselectionasa)
         ' The label depends on the selectedtext field, not on the text argument, so selectedtext
         ' must be set (not Nothing) before the menu is built. "hello world" gives "String" and
         ' "hello" gives "Term".
@@ -151,9 +151,9 @@ Partial Public Class userinterface
             typex = "Term"
         End If
 
-        Dim searchfors As New MenuItem("&Search for &this " & typex, AddressOf db)
+        Dim searchfors As New MenuItem("&Search for &this " & typex, AddressOf searchtext)
 
-        Dim speakselx As New MenuItem("&Dictate Selected", AddressOf dc)
+        Dim speakselx As New MenuItem("&Dictate Selected", AddressOf speakform1)
 
         cmenu.MenuItems.Add(copyo)
         cmenu.MenuItems.Add("-")
@@ -188,8 +188,8 @@ Partial Public Class userinterface
         dictaterservice = New System.ComponentModel.BackgroundWorker()
         ' Both handlers are attached before RunWorkerAsync, so the completion event cannot fire
         ' unhandled.
-        AddHandler dictaterservice.DoWork, AddressOf dd
-        AddHandler dictaterservice.RunWorkerCompleted, AddressOf de
+        AddHandler dictaterservice.DoWork, AddressOf speakthelines
+        AddHandler dictaterservice.RunWorkerCompleted, AddressOf dictationfinished
         dictaterservice.RunWorkerAsync()
     End Sub
     Private Sub copytexts()
@@ -212,12 +212,12 @@ Partial Public Class userinterface
 
     Private Sub editablemenushow(ByVal a As Control, point As Point)
         Dim cmenu As New ContextMenu
-        Dim cut As New MenuItem("&Cut", AddressOf df)
-        Dim copyo As New MenuItem("&Copy", AddressOf dg)
-        Dim paste As New MenuItem("&Paste", AddressOf dh)
-        Dim uni As New MenuItem("&Undo", AddressOf di)
-        Dim redo As New MenuItem("&Redo", AddressOf dj)
-        Dim bug As New MenuItem("&Report a Problem", AddressOf dk)
+        Dim cut As New MenuItem("&Cut", AddressOf browsercut)
+        Dim copyo As New MenuItem("&Copy", AddressOf browsercopy)
+        Dim paste As New MenuItem("&Paste", AddressOf browserpaste)
+        Dim uni As New MenuItem("&Undo", AddressOf browserundo)
+        Dim redo As New MenuItem("&Redo", AddressOf browserredo)
+        Dim bug As New MenuItem("&Report a Problem", AddressOf reportproblem)
         cmenu.MenuItems.Add(cut)
         cmenu.MenuItems.Add(copyo)
         cmenu.MenuItems.Add(paste)
@@ -257,17 +257,17 @@ Partial Public Class userinterface
     ''' </summary>
     Private Sub imagelinkstripshow(ThisControl As Control, thePoint As Point)
         Dim StripMenu As New ContextMenu
-        Dim Copyimage11 As New MenuItem("&Copy Image", AddressOf dl)
-        Dim CoppyimageA As New MenuItem("&Copy Image Address", AddressOf dm)
-        Dim openimageinnewtab As New MenuItem("Open &Image in New Tab", AddressOf dn)
+        Dim Copyimage11 As New MenuItem("&Copy Image", AddressOf copyimageclick)
+        Dim CoppyimageA As New MenuItem("&Copy Image Address", AddressOf copyimageaddres)
+        Dim openimageinnewtab As New MenuItem("Open &Image in New Tab", AddressOf openinnewtab)
 
-        Dim saveimageass As New MenuItem("&Save Image As", AddressOf dp)
+        Dim saveimageass As New MenuItem("&Save Image As", AddressOf saveimageas)
 
-        Dim opennewtabb As New MenuItem("&Open Link in New Tab", AddressOf dq)
-        Dim savelinkas As New MenuItem("Save Link &As", AddressOf dr)
+        Dim opennewtabb As New MenuItem("&Open Link in New Tab", AddressOf openlinkinnewtab)
+        Dim savelinkas As New MenuItem("Save Link &As", AddressOf savelinkas)
 
 
-        Dim copylink As New MenuItem("Copy Link &Location", AddressOf ds)
+        Dim copylink As New MenuItem("Copy Link &Location", AddressOf copylinkclick_Click)
 
         StripMenu.MenuItems.Add(opennewtabb)
         StripMenu.MenuItems.Add(savelinkas)
@@ -284,10 +284,10 @@ Partial Public Class userinterface
 
     Private Sub imagestripshow(thiscontrol As Control, theLocation As Point)
         Dim stripmenu As New ContextMenu
-        Dim DCopyimage As New MenuItem("&Copy Image", AddressOf dt)
-        Dim CopyImageAdd As New MenuItem("&Copy Image Address", AddressOf du)
-        Dim openimageNewtab As New MenuItem("Open &Image in New Tab", AddressOf dv)
-        Dim saveImageAs As New MenuItem("&Save Image As", AddressOf dw)
+        Dim DCopyimage As New MenuItem("&Copy Image", AddressOf copyimageclick)
+        Dim CopyImageAdd As New MenuItem("&Copy Image Address", AddressOf copyimageaddres)
+        Dim openimageNewtab As New MenuItem("Open &Image in New Tab", AddressOf openinnewtab)
+        Dim saveImageAs As New MenuItem("&Save Image As", AddressOf saveimageas)
         stripmenu.MenuItems.Add(DCopyimage)
         stripmenu.MenuItems.Add(CopyImageAdd)
         stripmenu.MenuItems.Add("-")
@@ -351,26 +351,26 @@ Partial Public Class userinterface
     End Sub
     Private Sub normalmenushow(ByVal thiscontrol As Control, ByVal theLocation As Point)
         Dim standardstrip As New ContextMenu
-        Dim backstrip As New MenuItem("&Back", AddressOf dx)
-        Dim forwardstrip As New MenuItem("&Forward", AddressOf dy)
+        Dim backstrip As New MenuItem("&Back", AddressOf backclick)
+        Dim forwardstrip As New MenuItem("&Forward", AddressOf forwardclick)
 
-        Dim reloadstrp As New MenuItem("&Reload", AddressOf dz)
-        Dim stopp As New MenuItem("&Stop", AddressOf ea)
-        Dim bkm As New MenuItem("&Bookmark this Page", AddressOf eb)
-        Dim shwhstry As New MenuItem("Show &History", AddressOf ec)
-        Dim saveasclick As New MenuItem("Save &Page As", AddressOf ed)
+        Dim reloadstrp As New MenuItem("&Reload", AddressOf reloadclick)
+        Dim stopp As New MenuItem("&Stop", AddressOf stopclick)
+        Dim bkm As New MenuItem("&Bookmark this Page", AddressOf bkmclick)
+        Dim shwhstry As New MenuItem("Show &History", AddressOf showhstry)
+        Dim saveasclick As New MenuItem("Save &Page As", AddressOf savepageasclick)
 
-        Dim saveasclick1 As New MenuItem("Save Object &As", AddressOf ee)
-        Dim translatestrip As New MenuItem("&Translate this Page", AddressOf ef)
-        Dim abouttab As New MenuItem("&About", AddressOf eg)
-        Dim ostripfind As New MenuItem("&Find", AddressOf eh)
-        Dim viewpgstrip As New MenuItem("&View Page Information", AddressOf ei)
+        Dim saveasclick1 As New MenuItem("Save Object &As", AddressOf saveasclick)
+        Dim translatestrip As New MenuItem("&Translate this Page", AddressOf transclick)
+        Dim abouttab As New MenuItem("&About", AddressOf aboutclick)
+        Dim ostripfind As New MenuItem("&Find", AddressOf find)
+        Dim viewpgstrip As New MenuItem("&View Page Information", AddressOf pageinfoclick)
 
-        Dim viewsourcestrip As New MenuItem("&View Source", AddressOf ej)
-        Dim applicationstrip As New MenuItem("Save as &Application", AddressOf ek)
-        Dim asdfas As New MenuItem("&Appstore Manager", AddressOf el)
-        Dim safetystrip As New MenuItem("&Safety Status", AddressOf em)
-        Dim exportaspdfstrip As New MenuItem("Export as &PDF File/Print", AddressOf en)
+        Dim viewsourcestrip As New MenuItem("&View Source", AddressOf viewsource)
+        Dim applicationstrip As New MenuItem("Save as &Application", AddressOf saveasapplicationclick)
+        Dim asdfas As New MenuItem("&Appstore Manager", AddressOf appmanagerclick)
+        Dim safetystrip As New MenuItem("&Safety Status", AddressOf safetystatus)
+        Dim exportaspdfstrip As New MenuItem("Export as &PDF File/Print", AddressOf exportaspdfclick)
 
         ' Bookmarking is disabled when the collection already holds this URL.
         If My.Settings.bkmcollection.Contains(MyWebControl.Source.AbsoluteUri.ToString) Then
@@ -554,13 +554,13 @@ Partial Public Class userinterface
     End Function
     Private Sub textlinkmenushow(ByVal thiscontrol As Control, theLocation As Point, text As String)
         Dim linksmenu As New ContextMenu
-        Dim copylink As New MenuItem("&Copy URL", AddressOf eo)
+        Dim copylink As New MenuItem("&Copy URL", AddressOf copytexts)
 
         ' selectedurlcoontext must not be Nothing here, or ToString throws while the menu is
         ' built.
-        Dim openlink As New MenuItem("&Open URL in New Tab (" & selectedurlcoontext.ToString & ")", AddressOf eq)
-        Dim savelink As New MenuItem("&Save Selected URL &As", AddressOf ep)
-        Dim viewsourecs As New MenuItem("&View Source of " & selectedurlcoontext.ToString, AddressOf er)
+        Dim openlink As New MenuItem("&Open URL in New Tab (" & selectedurlcoontext.ToString & ")", AddressOf contextopenurlinnewtab)
+        Dim savelink As New MenuItem("&Save Selected URL &As", AddressOf saveselectionasa)
+        Dim viewsourecs As New MenuItem("&View Source of " & selectedurlcoontext.ToString, AddressOf viewsourceselection)
         linksmenu.MenuItems.Add(openlink)
         linksmenu.MenuItems.Add(copylink)
         linksmenu.MenuItems.Add("-")

@@ -25,7 +25,7 @@ Partial Public Class userinterface
     End Sub
     Private Sub emaillinkmenushow(ByVal a As Control, ByVal point As Point, ByVal text As String)
         'Email Selection Link
-        Dim ContextMenu1 As New ContextMenu, MenuItem1 As New MenuItem("&Copy Email Address", AddressOf copytext), MenuItem3 As MenuItem, MenuItem4 As New MenuItem("&Save Email Address &As", AddressOf emailsaveas)
+        Dim ContextMenu1 As New ContextMenu, MenuItem1 As New MenuItem("&Copy Email Address", AddressOf copytexts), MenuItem3 As MenuItem, MenuItem4 As New MenuItem("&Save Email Address &As", AddressOf saveselectionasa)
         MenuItem3 = New MenuItem("&Mail to " + selectedemailaddress.ToString(), AddressOf mailtofunc)
         ContextMenu1.MenuItems.Add(MenuItem3)
         ContextMenu1.MenuItems.Add(MenuItem1)
