@@ -38,7 +38,7 @@ Public Class Form1
         ' again.
         Timer1.Enabled = False
         Try
-            Process.Start("DORRODEX Weblink.exe", cmd)
+            Process.Start(IO.Path.Combine(Application.StartupPath, "DORRODEX Weblink.exe"), cmd)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "DORRODEX Self Diagnosis Service")
         End Try

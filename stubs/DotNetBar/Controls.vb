@@ -31,7 +31,6 @@ Namespace DevComponents.DotNetBar
         Private _v As StringAlignment = StringAlignment.Center
 
         Public Sub New()
-            MyBase.AutoSize = False
             Align()
         End Sub
         <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
@@ -75,6 +74,7 @@ Namespace DevComponents.DotNetBar
         Private _tooltip As String = ""
         Private _image As Image
         Private _imagePosition As eImagePosition = eImagePosition.Left
+        Private _menu As ContextMenuStrip
 
         Public Property ColorTable As eButtonColor
         Public Property Style As eDotNetBarStyle
@@ -146,10 +146,15 @@ Namespace DevComponents.DotNetBar
 
         ''' <summary>Drops the SubItems down as a menu under the button.</summary>
         Public Sub ShowSubItems()
-            Dim menu As New ContextMenuStrip()
-            BaseItem.FillMenu(menu.Items, SubItems)
-            AddHandler menu.Closed, Sub() BeginInvoke(New Action(AddressOf menu.Dispose))
-            menu.Show(Me, New Point(0, Height))
+            _menu?.Dispose()
+            _menu = New ContextMenuStrip()
+            BaseItem.FillMenu(_menu.Items, SubItems)
+            _menu.Show(Me, New Point(0, Height))
+        End Sub
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then _menu?.Dispose()
+            MyBase.Dispose(disposing)
         End Sub
     End Class
 
@@ -287,6 +292,7 @@ Namespace DevComponents.DotNetBar.Controls
         <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property BackgroundStyle As New ElementStyle
         Public Property ChunkColor As Color
+        Public Property ChunkColor2 As Color
     End Class
 
     ''' <summary>A TextBox with DotNetBar's style properties (Border, watermark).</summary>
@@ -507,6 +513,39 @@ Namespace DevComponents.DotNetBar
 End Namespace
 
 Namespace DevComponents.Editors
+
+    ''' <summary>A whole-number editor on a NumericUpDown; Value stays between MinValue and MaxValue.</summary>
+    Public Class IntegerInput
+        Inherits NumericUpDown
+        Public Property ShowUpDown As Boolean = True
+
+        Public Shadows Property Value As Integer
+            Get
+                Return CInt(MyBase.Value)
+            End Get
+            Set(v As Integer)
+                MyBase.Value = Math.Max(Minimum, Math.Min(Maximum, v))
+            End Set
+        End Property
+
+        Public Property MinValue As Integer
+            Get
+                Return CInt(Minimum)
+            End Get
+            Set(v As Integer)
+                Minimum = v
+            End Set
+        End Property
+
+        Public Property MaxValue As Integer
+            Get
+                Return CInt(Maximum)
+            End Get
+            Set(v As Integer)
+                Maximum = v
+            End Set
+        End Property
+    End Class
 
     ''' <summary>An entry of a ComboBoxEx; it shows as its Text.</summary>
     <ToolboxItem(False), DesignTimeVisible(False)>

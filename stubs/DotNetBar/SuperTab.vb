@@ -1,6 +1,6 @@
 ' Stand-in for DevComponents DotNetBar, written for this project: SuperTabControl, a tab
 ' control whose tabs (SuperTabItem) each show one panel (SuperTabControlPanel). The tab strip is
-' drawn in the control's padding; each tab can carry a close button.
+' drawn beside the panels (outside DisplayRectangle); each tab can carry a close button.
 Imports System.ComponentModel
 Imports System.Collections.ObjectModel
 
@@ -131,8 +131,18 @@ Namespace DevComponents.DotNetBar
         Public Sub New()
             Tabs = New SuperTabItemCollection(Me)
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.UserPaint, True)
-            Padding = New Padding(0, StripSize, 0, 0)
         End Sub
+
+        ''' <summary>The area left for the panels, beside the strip.</summary>
+        Public Overrides ReadOnly Property DisplayRectangle As Rectangle
+            Get
+                Dim r = ClientRectangle
+                If _alignment = eTabStripAlignment.Left Then
+                    Return New Rectangle(LeftStripWidth, 0, Math.Max(0, r.Width - LeftStripWidth), r.Height)
+                End If
+                Return New Rectangle(0, StripSize, r.Width, Math.Max(0, r.Height - StripSize))
+            End Get
+        End Property
 
         Public ReadOnly Property Tabs As SuperTabItemCollection
         <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
@@ -149,7 +159,7 @@ Namespace DevComponents.DotNetBar
             End Get
             Set(value As eTabStripAlignment)
                 _alignment = value
-                Padding = If(value = eTabStripAlignment.Left, New Padding(LeftStripWidth, 0, 0, 0), New Padding(0, StripSize, 0, 0))
+                PerformLayout()
                 Invalidate()
             End Set
         End Property

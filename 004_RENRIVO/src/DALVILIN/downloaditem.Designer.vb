@@ -1,4 +1,4 @@
-Namespace DALVILIN
+Namespace RENRIVO
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class downloaditem
     Inherits System.Windows.Forms.UserControl

@@ -1,5 +1,5 @@
 Imports DALVILIN.Bn.Classes.FileDownloader
-Namespace DALVILIN
+Namespace RENRIVO
 Public Class downloaditem
     Private WithEvents downloader As New DALVILIN.Bn.Classes.FileDownloader(False)
     Dim path As String
@@ -16,7 +16,7 @@ Friend Sub initiatedownload(ByVal dest As Uri)
             If dlg.ShowDialog() = DialogResult.OK Then
                 .Files.Clear()
                 .LocalDirectory = dlg.SelectedPath
-                .Files.Add(New Bn.Classes.FileDownloader.FileInfo(dest.ToString))
+                .Files.Add(New DALVILIN.Bn.Classes.FileDownloader.FileInfo(dest.ToString))
                 .Start()
             End If
         End With

@@ -21,8 +21,6 @@ Partial Public Class appinterface
 
     Dim itemSelected As Integer = -1
 
-    Private Declare Function LockWorkStation Lib "user32.dll" () As Long
-
     Private Sub allocate()
         faviconholder.Image = resx.returnfaviconholder()
     End Sub

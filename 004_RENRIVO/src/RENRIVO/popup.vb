@@ -503,8 +503,15 @@ Public Class popup
         sourceviewer.Show()
     End Sub
     Private Sub pageinfoclick()
-
-
+        ' The other version's page information dialog (DALVILIN/popup.vb) fills this item.
+        DALVILIN.pageinfo.LabelX1.Text = popupcontrol.Title
+        DALVILIN.pageinfo.protocol.Text = "Hyper Text Transfer Protocol"
+        DALVILIN.pageinfo.cookies.Text = "Maybe"
+        DALVILIN.pageinfo.hostname.Text = popupcontrol.Source.Host
+        DALVILIN.pageinfo.type.Text = popupcontrol.Source.HostNameType.ToString
+        DALVILIN.pageinfo.pageadd.Text = popupcontrol.Source.AbsoluteUri.ToString
+        DALVILIN.pageinfo.ency.Text = "No"
+        DALVILIN.pageinfo.ShowDialog()
     End Sub
     Private Sub saveasapplicationclick()
         saveasapp.appname.Text = popupcontrol.Title
