@@ -141,11 +141,10 @@ End Namespace
 Namespace DevComponents.DotNetBar.Keyboard
 
     Public Enum TouchKeyboardStyle
-        Inline
         Floating
     End Enum
 
-    ''' <summary>An on-screen keyboard device, not rebuilt: ShowKeyboard keeps the target and focuses it.</summary>
+    ''' <summary>An on-screen keyboard device, not rebuilt: ShowKeyboard focuses the target control.</summary>
     Public Class TouchKeyboard
         Inherits Component
         Public Property Location As Point
@@ -153,10 +152,8 @@ Namespace DevComponents.DotNetBar.Keyboard
         Public Property FloatingLocation As Point
         Public Property FloatingSize As Size
         Public Property Text As String = ""
-        Public ReadOnly Property CurrentControl As Control
 
         Public Sub ShowKeyboard(control As Control, style As TouchKeyboardStyle)
-            _CurrentControl = control
             If control IsNot Nothing AndAlso control.CanFocus Then control.Focus()
         End Sub
     End Class

@@ -19,9 +19,7 @@ Namespace DevComponents.DotNetBar
         Public Sub New()
         End Sub
         Public Sub New(cornerSize As Integer)
-            Me.CornerSize = cornerSize
         End Sub
-        Public Property CornerSize As Integer
     End Class
 
     ''' <summary>A Label; TextAlignment and TextLineAlignment set its alignment.</summary>
@@ -67,7 +65,8 @@ Namespace DevComponents.DotNetBar
         End Sub
     End Class
 
-    ''' <summary>A Button whose SubItems drop down as a menu of items whose Click fires.</summary>
+    ''' <summary>A Button; with SubItems it is a split button: its arrow part drops them down as a
+    ''' menu of items whose Click fires, the rest of it raises Click.</summary>
     Public Class ButtonX
         Inherits Button
         Private Shared ReadOnly Tips As New ToolTip()
@@ -139,13 +138,41 @@ Namespace DevComponents.DotNetBar
             If HoverImage IsNot Nothing Then MyBase.Image = _image
         End Sub
 
+        Private Const ArrowWidth As Integer = 14
+        Private _arrowHit As Boolean
+
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            _arrowHit = SubItems.Count > 0 AndAlso e.X >= Width - ArrowWidth
+            MyBase.OnMouseDown(e)
+        End Sub
+
+        Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
+            MyBase.OnMouseUp(e)
+            _arrowHit = False
+        End Sub
+
         Protected Overrides Sub OnClick(e As EventArgs)
-            MyBase.OnClick(e)
-            If SubItems.Count > 0 Then ShowSubItems()
+            If _arrowHit Then
+                _arrowHit = False
+                ShowSubItems()
+            Else
+                MyBase.OnClick(e)
+            End If
+        End Sub
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If SubItems.Count = 0 Then Return
+            Dim x = Width - ArrowWidth
+            e.Graphics.DrawLine(SystemPens.ControlDark, x, 4, x, Height - 5)
+            Dim cx = x + ArrowWidth \ 2, cy = Height \ 2
+            Using b As New SolidBrush(ForeColor)
+                e.Graphics.FillPolygon(b, {New Point(cx - 3, cy - 1), New Point(cx + 4, cy - 1), New Point(cx, cy + 3)})
+            End Using
         End Sub
 
         ''' <summary>Drops the SubItems down as a menu under the button.</summary>
-        Public Sub ShowSubItems()
+        Private Sub ShowSubItems()
             _menu?.Dispose()
             _menu = New ContextMenuStrip()
             BaseItem.FillMenu(_menu.Items, SubItems)
@@ -158,23 +185,13 @@ Namespace DevComponents.DotNetBar
         End Sub
     End Class
 
-    Public Class ExpandedChangeEventArgs
-        Inherits EventArgs
-        Public Sub New(newExpandedState As Boolean)
-            Me.NewExpandedState = newExpandedState
-        End Sub
-        Public ReadOnly Property NewExpandedState As Boolean
-    End Class
-
     ''' <summary>A Splitter that also hides and shows its ExpandableControl (Expanded; a click toggles).</summary>
     Public Class ExpandableSplitter
         Inherits Splitter
         Private _expanded As Boolean = True
         Private _down As Point
-        Public Event ExpandedChanged As EventHandler(Of ExpandedChangeEventArgs)
         Public Property ExpandableControl As Control
         Public Property Style As eSplitterStyle
-        Public Property AnimationTime As Integer
         Public Property BackColor2 As Color
         Public Property BackColorSchemePart As eColorSchemePart
         Public Property BackColor2SchemePart As eColorSchemePart
@@ -207,7 +224,6 @@ Namespace DevComponents.DotNetBar
                 If value = _expanded Then Return
                 _expanded = value
                 If ExpandableControl IsNot Nothing Then ExpandableControl.Visible = value
-                RaiseEvent ExpandedChanged(Me, New ExpandedChangeEventArgs(value))
             End Set
         End Property
 
@@ -223,14 +239,12 @@ Namespace DevComponents.DotNetBar
     End Class
 
     Public Enum eSplitterStyle
-        Office2003
         Office2007
     End Enum
 
     ''' <summary>Colour of an item style with its colour scheme part: plain values.</summary>
     <TypeConverter(GetType(ExpandableObjectConverter))>
     Public Class ItemStyleColor
-        Public Property Color As Color
         Public Property ColorSchemePart As eColorSchemePart
     End Class
 
@@ -238,7 +252,6 @@ Namespace DevComponents.DotNetBar
     Public Class ItemStyle
         Public Property Alignment As StringAlignment
         Public ReadOnly Property BackColor1 As New ItemStyleColor
-        Public ReadOnly Property BackColor2 As New ItemStyleColor
         Public ReadOnly Property ForeColor As New ItemStyleColor
         Public ReadOnly Property BorderColor As New ItemStyleColor
         Public Property Border As eBorderType
@@ -357,8 +370,7 @@ Namespace DevComponents.DotNetBar.Controls
         Public Property OffBackColor As Color = SystemColors.ControlDark
         Public Property OnTextColor As Color = Color.White
         Public Property OffTextColor As Color = Color.White
-        Public Property OnValue As Object = "Y"
-        Public Property OffValue As Object = "N"
+        Private Const OnValue As String = "Y", OffValue As String = "N"
 
         Public Sub New()
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.UserPaint, True)
@@ -425,7 +437,7 @@ Namespace DevComponents.DotNetBar.Controls
         Public Property Style As eDotNetBarStyle
         Public Property ProgressBarType As eCircularProgressType
         Public Property ProgressColor As Color = Color.DarkSlateGray
-        Public Property Maximum As Integer = 100
+        Private Const Maximum As Integer = 100
 
         Public Sub New()
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.UserPaint Or ControlStyles.SupportsTransparentBackColor, True)
@@ -466,7 +478,7 @@ Namespace DevComponents.DotNetBar.Controls
             Using p As New Pen(ProgressColor, Math.Max(2, d \ 6))
                 If _running Then
                     e.Graphics.DrawArc(p, r, _angle, 270)
-                ElseIf Maximum > 0 AndAlso _value > 0 Then
+                ElseIf _value > 0 Then
                     e.Graphics.DrawArc(p, r, -90, CSng(360.0 * _value / Maximum))
                 End If
             End Using
@@ -506,7 +518,6 @@ End Namespace
 Namespace DevComponents.DotNetBar
 
     Public Enum eCircularProgressType
-        Line
         Donut
     End Enum
 

@@ -1,5 +1,5 @@
 ' Stand-in for DevComponents DotNetBar, written for this project: the styled forms
-' (MetroForm, MetroAppForm, Office2007Form), plain Form subclasses.
+' (MetroForm, MetroAppForm), plain Form subclasses.
 Namespace DevComponents.DotNetBar.Metro
 
     ''' <summary>A Form; TitleText sets the caption, Sizable lets the user resize it.</summary>

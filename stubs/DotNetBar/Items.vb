@@ -26,8 +26,6 @@ Namespace DevComponents.DotNetBar
         Public Property Enabled As Boolean = True
         Public Property Tooltip As String = ""
         Public Property GlobalItem As Boolean = True
-        Public Property Tag As Object
-        Public Property BeginGroup As Boolean
         Public ReadOnly Property SubItems As New SubItemsCollection
         Public Event Click As EventHandler
 
@@ -45,12 +43,8 @@ Namespace DevComponents.DotNetBar
         End Sub
 
         ''' <summary>Raises Click as a user's click does.</summary>
-        Public Overridable Sub RaiseClick()
-            If Enabled Then OnClick(EventArgs.Empty)
-        End Sub
-
-        Protected Overridable Sub OnClick(e As EventArgs)
-            RaiseEvent Click(Me, e)
+        Friend Sub RaiseClick()
+            If Enabled Then RaiseEvent Click(Me, EventArgs.Empty)
         End Sub
 
         ''' <summary>Makes the menu entry that shows this item.</summary>
@@ -64,9 +58,7 @@ Namespace DevComponents.DotNetBar
         ''' <summary>Adds a menu entry for each visible item.</summary>
         Friend Shared Sub FillMenu(target As ToolStripItemCollection, items As IEnumerable(Of BaseItem))
             For Each it In items
-                If Not it.Visible Then Continue For
-                If it.BeginGroup AndAlso target.Count > 0 Then target.Add(New ToolStripSeparator())
-                target.Add(it.CreateMenuItem())
+                If it.Visible Then target.Add(it.CreateMenuItem())
             Next
         End Sub
     End Class

@@ -71,22 +71,13 @@ Namespace DevComponents.DotNetBar
         Public Property CornerTypeBottomRight As eCornerType
         Public Property CornerDiameter As Integer
         Public Property BackColor As Color
-        Public Property BackColor2 As Color
-        Public Property BackColorGradientAngle As Integer
-        Public Property BackColorSchemePart As eColorSchemePart
-        Public Property BackColor2SchemePart As eColorSchemePart
         Public Property BorderColor As Color
-        Public Property BorderColorSchemePart As eColorSchemePart
-        Public Property Border As eStyleBorderType
         Public Property BorderLeft As eStyleBorderType
         Public Property BorderRight As eStyleBorderType
         Public Property BorderTop As eStyleBorderType
         Public Property BorderBottom As eStyleBorderType
-        Public Property BorderWidth As Integer
         Public Property BorderTopWidth As Integer
         Public Property BorderRightWidth As Integer
-        Public Property TextColor As Color
-        Public Property TextColorSchemePart As eColorSchemePart
     End Class
 
 End Namespace

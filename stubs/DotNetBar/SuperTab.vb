@@ -7,7 +7,6 @@ Imports System.Collections.ObjectModel
 Namespace DevComponents.DotNetBar
 
     Public Enum eSuperTabStyle
-        Office2007
         Office2010BackstageBlue
     End Enum
 
@@ -16,21 +15,12 @@ Namespace DevComponents.DotNetBar
         Left
     End Enum
 
-    Public Enum eEventSource
-        Code
-        Mouse
-    End Enum
-
     Public Class SuperTabStripSelectedTabChangedEventArgs
         Inherits EventArgs
-        Public Sub New(oldValue As BaseItem, newValue As BaseItem, eventSource As eEventSource)
-            Me.OldValue = oldValue
+        Public Sub New(newValue As BaseItem)
             Me.NewValue = newValue
-            Me.EventSource = eventSource
         End Sub
-        Public ReadOnly Property OldValue As BaseItem
         Public ReadOnly Property NewValue As BaseItem
-        Public ReadOnly Property EventSource As eEventSource
     End Class
 
     ''' <summary>One tab: its caption (Text) and the panel it shows (AttachedControl).</summary>
@@ -176,7 +166,7 @@ Namespace DevComponents.DotNetBar
                 Return _selected
             End Get
             Set(value As SuperTabItem)
-                SelectTab(value, eEventSource.Code)
+                SelectTab(value)
             End Set
         End Property
 
@@ -186,7 +176,7 @@ Namespace DevComponents.DotNetBar
             End Get
             Set(value As Integer)
                 If value >= 0 AndAlso value < Tabs.Count Then
-                    SelectTab(TryCast(Tabs(value), SuperTabItem), eEventSource.Code)
+                    SelectTab(TryCast(Tabs(value), SuperTabItem))
                 Else
                     _pendingIndex = value
                 End If
@@ -199,13 +189,15 @@ Namespace DevComponents.DotNetBar
             End Get
         End Property
 
-        ''' <summary>Adds a tab with its own empty panel at the end of the strip.</summary>
+        ''' <summary>Adds a tab with its own empty panel at the end of the strip; the first tab of
+        ''' an empty control becomes the selected one, as with a TabControl.</summary>
         Public Function CreateTab(text As String) As SuperTabItem
             Dim item As New SuperTabItem With {.Text = text}
             Dim panel As New SuperTabControlPanel With {.Dock = DockStyle.Fill, .Visible = False}
             Controls.Add(panel)
             panel.TabItem = item
             Tabs.Add(item)
+            If _selected Is Nothing Then SelectTab(item)
             Return item
         End Function
 
@@ -214,7 +206,7 @@ Namespace DevComponents.DotNetBar
             For i = SelectedTabIndex + 1 To Tabs.Count - 1
                 Dim t = TryCast(Tabs(i), SuperTabItem)
                 If t IsNot Nothing AndAlso t.Visible Then
-                    SelectTab(t, eEventSource.Code)
+                    SelectTab(t)
                     Return True
                 End If
             Next
@@ -222,7 +214,7 @@ Namespace DevComponents.DotNetBar
         End Function
 
         ''' <summary>Removes a tab and disposes its panel; a neighbour takes the selection.</summary>
-        Public Sub CloseTab(tab As SuperTabItem)
+        Friend Sub CloseTab(tab As SuperTabItem)
             Dim index = Tabs.IndexOf(tab)
             If index < 0 Then Return
             Dim wasSelected = tab Is _selected
@@ -233,25 +225,17 @@ Namespace DevComponents.DotNetBar
                 panel.Dispose()
             End If
             If wasSelected Then
-                Dim [next] As SuperTabItem = Nothing
-                If Tabs.Count > 0 Then [next] = TryCast(Tabs(Math.Min(index, Tabs.Count - 1)), SuperTabItem)
-                Dim old = _selected
                 _selected = Nothing
-                If [next] IsNot Nothing Then
-                    SelectTab([next], eEventSource.Code, old)
-                Else
-                    RaiseEvent SelectedTabChanged(Me, New SuperTabStripSelectedTabChangedEventArgs(old, Nothing, eEventSource.Code))
-                End If
+                If Tabs.Count > 0 Then SelectTab(TryCast(Tabs(Math.Min(index, Tabs.Count - 1)), SuperTabItem))
             End If
             UpdatePanels()
         End Sub
 
-        Private Sub SelectTab(tab As SuperTabItem, source As eEventSource, Optional old As BaseItem = Nothing)
+        Private Sub SelectTab(tab As SuperTabItem)
             If tab Is Nothing OrElse tab Is _selected OrElse Not Tabs.Contains(tab) Then Return
-            If old Is Nothing Then old = _selected
             _selected = tab
             UpdatePanels()
-            RaiseEvent SelectedTabChanged(Me, New SuperTabStripSelectedTabChangedEventArgs(old, tab, source))
+            RaiseEvent SelectedTabChanged(Me, New SuperTabStripSelectedTabChangedEventArgs(tab))
         End Sub
 
         ''' <summary>Shows the selected tab's panel only, and applies a selection asked for early.</summary>
@@ -357,7 +341,7 @@ Namespace DevComponents.DotNetBar
                 If onClose Then
                     CloseTab(item)
                 Else
-                    SelectTab(item, eEventSource.Mouse)
+                    SelectTab(item)
                 End If
             End If
             RaiseEvent TabStripMouseClick(Me, e)

@@ -1002,7 +1002,7 @@ Namespace My
             Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"Ctrl+Alt+H - Home page"& _ 
             Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"Ctrl+Shift+B - Backup manager"& _ 
             Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"Ctrl+Alt+S - Settings"& _ 
-            Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"Ctrl+Alt+Shift+P - Settings, second tab"& _ 
+            Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"Ctrl+Alt+Shift+P - Privacy settings"& _ 
             Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"Ctrl+Alt+O - OSPFC safety panel"& _ 
             Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"Ctrl+Alt+K - Site blocker"& _ 
             Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"Ctrl+Enter (address bar) - Add the default domain ending")>  _

@@ -264,7 +264,7 @@ Partial Public Class userinterface
         Dim saveimageass As New MenuItem("&Save Image As", AddressOf saveimageas)
 
         Dim opennewtabb As New MenuItem("&Open Link in New Tab", AddressOf openlinkinnewtab)
-        Dim savelinkas As New MenuItem("Save Link &As", AddressOf savelinkas)
+        Dim savelinkas As New MenuItem("Save Link &As", AddressOf Me.savelinkas)
 
 
         Dim copylink As New MenuItem("Copy Link &Location", AddressOf copylinkclick_Click)
@@ -287,7 +287,7 @@ Partial Public Class userinterface
         Dim DCopyimage As New MenuItem("&Copy Image", AddressOf copyimageclick)
         Dim CopyImageAdd As New MenuItem("&Copy Image Address", AddressOf copyimageaddres)
         Dim openimageNewtab As New MenuItem("Open &Image in New Tab", AddressOf openinnewtab)
-        Dim saveImageAs As New MenuItem("&Save Image As", AddressOf saveimageas)
+        Dim saveImageAs As New MenuItem("&Save Image As", AddressOf Me.saveimageas)
         stripmenu.MenuItems.Add(DCopyimage)
         stripmenu.MenuItems.Add(CopyImageAdd)
         stripmenu.MenuItems.Add("-")
@@ -360,7 +360,7 @@ Partial Public Class userinterface
         Dim shwhstry As New MenuItem("Show &History", AddressOf showhstry)
         Dim saveasclick As New MenuItem("Save &Page As", AddressOf savepageasclick)
 
-        Dim saveasclick1 As New MenuItem("Save Object &As", AddressOf saveasclick)
+        Dim saveasclick1 As New MenuItem("Save Object &As", AddressOf Me.saveasclick)
         Dim translatestrip As New MenuItem("&Translate this Page", AddressOf transclick)
         Dim abouttab As New MenuItem("&About", AddressOf aboutclick)
         Dim ostripfind As New MenuItem("&Find", AddressOf find)
