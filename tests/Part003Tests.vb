@@ -1,6 +1,5 @@
 Imports System.Collections.ObjectModel
 Imports System.Reflection
-Imports System.Reflection.Emit
 Imports Microsoft.VisualBasic.ApplicationServices
 
 ''' <summary>
@@ -29,15 +28,6 @@ Public Class Part003Tests
         Return CType(GetType(WindowsFormsApplicationBase).GetProperty("MainForm", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(app), Form)
     End Function
 
-    Private Shared Function PumpUntil(condition As Func(Of Boolean), seconds As Double) As Boolean
-        Dim limit As DateTime = DateTime.Now.AddSeconds(seconds)
-        While Not condition() AndAlso DateTime.Now < limit
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
-        Return condition()
-    End Function
-
     Private Function NewFolder(name As String) As String
         Dim root As String = IO.Path.Combine(IO.Path.GetTempPath(), "p003-" & Guid.NewGuid().ToString("N"))
         roots.Add(root)
@@ -52,23 +42,6 @@ Public Class Part003Tests
         IO.File.Copy("/bin/sleep", exe)
         Return Process.Start(New ProcessStartInfo(exe, seconds.ToString) With {.UseShellExecute = False})
     End Function
-
-    ''' <summary>Saves a managed "DORRODEX Weblink.exe" into folder that writes its arguments to marker.</summary>
-    Private Shared Sub WriteStandInBrowser(folder As String, marker As String)
-        Dim ab As AssemblyBuilder = AppDomain.CurrentDomain.DefineDynamicAssembly(New AssemblyName("DORRODEX Weblink"), AssemblyBuilderAccess.Save, folder)
-        Dim tb As TypeBuilder = ab.DefineDynamicModule("DORRODEX Weblink", "DORRODEX Weblink.exe").DefineType("StandIn", TypeAttributes.Public)
-        Dim main As MethodBuilder = tb.DefineMethod("Main", MethodAttributes.Public Or MethodAttributes.Static, Nothing, {GetType(String())})
-        Dim il As ILGenerator = main.GetILGenerator()
-        il.Emit(OpCodes.Ldstr, marker)
-        il.Emit(OpCodes.Ldstr, " ")
-        il.Emit(OpCodes.Ldarg_0)
-        il.Emit(OpCodes.Call, GetType(String).GetMethod("Join", {GetType(String), GetType(String())}))
-        il.Emit(OpCodes.Call, GetType(IO.File).GetMethod("WriteAllText", {GetType(String), GetType(String)}))
-        il.Emit(OpCodes.Ret)
-        tb.CreateType()
-        ab.SetEntryPoint(main, PEFileKinds.ConsoleApplication)
-        ab.Save("DORRODEX Weblink.exe")
-    End Sub
 
     <Fact>
     Public Sub ErrorInitShowsCodeDescriptionHeaderAndFooter()
@@ -94,7 +67,7 @@ Public Class Part003Tests
             Next
         Next
         Dim marker As String = IO.Path.Combine(bin, "started.txt")
-        WriteStandInBrowser(bin, marker)
+        WriteStandIn(bin, "DORRODEX Weblink", marker)
         Dim psi As New ProcessStartInfo("mono", """" & IO.Path.Combine(bin, "reweb.exe") & """ DORRODEX-APP-DIAG-SERVICESETTINGS-CHANGE")
         psi.UseShellExecute = False
         psi.WorkingDirectory = IO.Path.GetTempPath()
