@@ -11,9 +11,11 @@ Public Class ClearaskTests
     <InlineData("Button3", DialogResult.Ignore)>
     <InlineData("Cancel_Button", DialogResult.Cancel)>
     Public Sub EachButtonHandsItsOwnResultToTheCaller(button As String, expected As DialogResult)
-        Using dialog As New clearask()
-            AddHandler dialog.Shown, Sub() CType(dialog.Controls.Find(button, True)(0), Button).PerformClick()
-            Assert.Equal(expected, dialog.ShowDialog())
-        End Using
+        OnUiThread(Sub()
+                       Using dialog As New clearask()
+                           AddHandler dialog.Shown, Sub() CType(dialog.Controls.Find(button, True)(0), Button).PerformClick()
+                           Assert.Equal(expected, dialog.ShowDialog())
+                       End Using
+                   End Sub)
     End Sub
 End Class

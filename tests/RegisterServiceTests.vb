@@ -30,16 +30,18 @@ Public Class RegisterServiceTests
     ''' </summary>
     <Fact>
     Public Sub FailedWriteReportsFailure()
-        Dim store = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
-        Directory.CreateDirectory(Path.Combine(store, "ClassesRoot"))
-        ' A plain file where the "css" key must go makes its write throw.
-        File.WriteAllText(Path.Combine(store, "ClassesRoot", "css"), "")
-        Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", store)
-        Using form As New OBNEZO.Form1()
-            Dim registerprogram = GetType(OBNEZO.Form1).GetMethod("registerprogram", BindingFlags.NonPublic Or BindingFlags.Instance)
-            Assert.False(CBool(registerprogram.Invoke(form, Nothing)))
-        End Using
-        Assert.Equal("html", Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(".html").GetValue(""))
-        Assert.Null(Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(".htm"))
+        OnUiThread(Sub()
+                       Dim store = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+                       Directory.CreateDirectory(Path.Combine(store, "ClassesRoot"))
+                       ' A plain file where the "css" key must go makes its write throw.
+                       File.WriteAllText(Path.Combine(store, "ClassesRoot", "css"), "")
+                       Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", store)
+                       Using form As New OBNEZO.Form1()
+                           Dim registerprogram = GetType(OBNEZO.Form1).GetMethod("registerprogram", BindingFlags.NonPublic Or BindingFlags.Instance)
+                           Assert.False(CBool(registerprogram.Invoke(form, Nothing)))
+                       End Using
+                       Assert.Equal("html", Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(".html").GetValue(""))
+                       Assert.Null(Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(".htm"))
+                   End Sub)
     End Sub
 End Class

@@ -40,25 +40,28 @@ Friend Module TestSupport
 
     ''' <summary>
     ''' A web site on 127.0.0.1 whose every page is titled after its path: /home gives "Page home".
+    ''' It answers on its own thread, one request at a time.
     ''' </summary>
     Friend Function LocalSite() As String
         If site Is Nothing Then
-            Dim port As Integer = New Random().Next(20000, 60000)
-            Dim listener As New HttpListener()
-            listener.Prefixes.Add("http://127.0.0.1:" & port & "/")
+            Dim listener As New Sockets.TcpListener(IPAddress.Loopback, 0)
             listener.Start()
             Dim serve As New Threading.Thread(
                 Sub()
                     While True
-                        Dim c As HttpListenerContext = listener.GetContext()
-                        Dim page As Byte() = System.Text.Encoding.UTF8.GetBytes("<html><head><title>Page " & c.Request.Url.AbsolutePath.Trim("/"c) & "</title></head><body>local</body></html>")
-                        c.Response.ContentType = "text/html"
-                        c.Response.OutputStream.Write(page, 0, page.Length)
-                        c.Response.Close()
+                        Using client As Sockets.TcpClient = listener.AcceptTcpClient(), stream As IO.Stream = client.GetStream()
+                            Dim reader As New IO.StreamReader(stream)
+                            Dim path As String = reader.ReadLine().Split(" "c)(1)
+                            While reader.ReadLine() <> ""
+                            End While
+                            Dim body As String = "<html><head><title>Page " & path.Trim("/"c) & "</title></head><body>local</body></html>"
+                            Dim page As Byte() = System.Text.Encoding.UTF8.GetBytes("HTTP/1.0 200 OK" & vbCrLf & "Content-Type: text/html" & vbCrLf & "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf & body)
+                            stream.Write(page, 0, page.Length)
+                        End Using
                     End While
                 End Sub) With {.IsBackground = True}
             serve.Start()
-            site = "http://127.0.0.1:" & port
+            site = "http://127.0.0.1:" & CType(listener.LocalEndpoint, IPEndPoint).Port
         End If
         Return site
     End Function
