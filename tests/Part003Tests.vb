@@ -1,7 +1,3 @@
-Imports System.Collections.ObjectModel
-Imports System.Reflection
-Imports Microsoft.VisualBasic.ApplicationServices
-
 ''' <summary>
 ''' Part 003 (reweb.exe): each start argument through the program's own Startup handler and forms.
 ''' </summary>
@@ -21,11 +17,7 @@ Public Class Part003Tests
 
     ''' <summary>Runs reweb's Startup handler with args; returns the main form it chose.</summary>
     Private Shared Function Start(ByRef cancelled As Boolean, ParamArray args As String()) As Form
-        Dim app As New DIAGNOSIS_CENTER.My.MyApplication()
-        Dim e As New StartupEventArgs(New ReadOnlyCollection(Of String)(args))
-        GetType(DIAGNOSIS_CENTER.My.MyApplication).GetMethod("MyApplication_Startup", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(app, {app, e})
-        cancelled = e.Cancel
-        Return CType(GetType(WindowsFormsApplicationBase).GetProperty("MainForm", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(app), Form)
+        Return RunStartup(New DIAGNOSIS_CENTER.My.MyApplication(), cancelled, args)
     End Function
 
     Private Function NewFolder(name As String) As String

@@ -34,12 +34,8 @@ Public Class Part004Tests
     ''' </summary>
     Private Shared Function Start(ByRef cancelled As Boolean, ParamArray args As String()) As Form
         Dim app As New Global.My.MyApplication()
-        Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
-        GetType(Global.My.MyApplication).GetMethod("OnCreateMainForm", flags).Invoke(app, Nothing)
-        Dim e As New StartupEventArgs(New ReadOnlyCollection(Of String)(args))
-        GetType(Global.My.MyApplication).GetMethod("MyApplication_Startup", flags).Invoke(app, {app, e})
-        cancelled = e.Cancel
-        Dim main = CType(GetType(WindowsFormsApplicationBase).GetProperty("MainForm", flags).GetValue(app), Form)
+        GetType(Global.My.MyApplication).GetMethod("OnCreateMainForm", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(app, Nothing)
+        Dim main As Form = RunStartup(app, cancelled, args)
         If Not cancelled Then main.Show()
         Return main
     End Function

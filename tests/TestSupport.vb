@@ -1,7 +1,9 @@
+Imports System.Collections.ObjectModel
 Imports System.Drawing
 Imports System.Net
 Imports System.Reflection
 Imports System.Reflection.Emit
+Imports Microsoft.VisualBasic.ApplicationServices
 
 ' Forms of several parts are made in one process: one test at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -17,6 +19,18 @@ Friend Module TestSupport
             Threading.Thread.Sleep(20)
         End While
         Return condition()
+    End Function
+
+    ''' <summary>
+    ''' Runs a program's Startup handler with args, as its application framework raises it;
+    ''' returns the main form the program has then, and whether the start was cancelled.
+    ''' </summary>
+    Friend Function RunStartup(app As WindowsFormsApplicationBase, ByRef cancelled As Boolean, args As String()) As Form
+        Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
+        Dim e As New StartupEventArgs(New ReadOnlyCollection(Of String)(args))
+        app.GetType().GetMethod("MyApplication_Startup", flags).Invoke(app, {app, e})
+        cancelled = e.Cancel
+        Return CType(GetType(WindowsFormsApplicationBase).GetProperty("MainForm", flags).GetValue(app), Form)
     End Function
 
     ''' <summary>Saves a managed program <paramref name="name"/>.exe into folder that writes its arguments to marker.</summary>
